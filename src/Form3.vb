@@ -5,7 +5,7 @@ Public Class Form3
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' An empty search string would match at every position, so the loop could not end.
         If TextBox1.Text = "" Then : Exit Sub : End If
-        Dim yes As Integer = InStr(start, Form1.TextBox1.Text, TextBox1.Text, CompareMethod.Binary)
+        Dim yes As Integer = InStr(1, Form1.TextBox1.Text, TextBox1.Text, CompareMethod.Binary)
         While Not yes = 0
             Form1.TextBox1.SelectionStart = yes - 1
             Form1.TextBox1.SelectionLength = Len(TextBox1.Text)

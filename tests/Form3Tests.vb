@@ -86,6 +86,8 @@ Public Class Form3Tests
     Public Sub ReplaceAllReplacesEveryMatchOnce()
         Dim dialog = OpenDialog("a b a", "a", "aa")
         Dim text = MyProject.Forms.Form1.TextBox1
+        ' A find before it leaves the search past the first match; replace all still starts at the top.
+        Click(dialog.Button2)
         Click(dialog.Button1)
         Assert.Equal("aa b aa", text.Text)
         Assert.Equal("已替换2处", dialog.Labelcount.Text)
