@@ -5,16 +5,16 @@ Public Class Form3
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' An empty search string would match at every position, so the loop could not end.
         If TextBox1.Text = "" Then : Exit Sub : End If
-        Dim yes As Integer = InStr(1, Form1.TextBox1.Text, TextBox1.Text, CompareMethod.Binary)
-        While Not yes = 0
-            Form1.TextBox1.SelectionStart = yes - 1
+        Dim position As Integer = InStr(1, Form1.TextBox1.Text, TextBox1.Text, CompareMethod.Binary)
+        While Not position = 0
+            Form1.TextBox1.SelectionStart = position - 1
             Form1.TextBox1.SelectionLength = Len(TextBox1.Text)
             Form1.TextBox1.SelectedText = TextBox2.Text
             ' After SelectedText is set, the caret sits after the inserted text, so the search
             ' resumes past the replacement and never matches inside it.
             start = Form1.TextBox1.SelectionStart + 1
             count = count + 1
-            yes = InStr(start, Form1.TextBox1.Text, TextBox1.Text, CompareMethod.Binary)
+            position = InStr(start, Form1.TextBox1.Text, TextBox1.Text, CompareMethod.Binary)
         End While
         start = 1
         Labelcount.Text = "已替换" & count & "处"
@@ -33,9 +33,9 @@ Public Class Form3
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Form1.TextBox1.Focus()
 
-        Dim yes As Integer = InStr(start, Form1.TextBox1.Text, TextBox1.Text, CompareMethod.Binary)
-        If Not yes = 0 Then
-            Form1.TextBox1.SelectionStart = yes - 1
+        Dim position As Integer = InStr(start, Form1.TextBox1.Text, TextBox1.Text, CompareMethod.Binary)
+        If Not position = 0 Then
+            Form1.TextBox1.SelectionStart = position - 1
             Form1.TextBox1.SelectionLength = Len(TextBox1.Text)
             Form1.TextBox1.ScrollToCaret()
             ' InStr is 1-based and SelectionStart 0-based: a match found at 5 with length 3 gives
@@ -52,14 +52,14 @@ Public Class Form3
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Form1.TextBox1.Focus()
 
-        Dim yes As Integer = InStr(start, Form1.TextBox1.Text, TextBox1.Text, CompareMethod.Binary)
-        If Not yes = 0 Then
-            Form1.TextBox1.SelectionStart = yes - 1
+        Dim position As Integer = InStr(start, Form1.TextBox1.Text, TextBox1.Text, CompareMethod.Binary)
+        If Not position = 0 Then
+            Form1.TextBox1.SelectionStart = position - 1
             Form1.TextBox1.SelectionLength = Len(TextBox1.Text)
             Form1.TextBox1.ScrollToCaret()
             Form1.TextBox1.SelectedText = TextBox2.Text
             ' Reselects the replacement text and searches on after it.
-            Form1.TextBox1.SelectionStart = yes - 1
+            Form1.TextBox1.SelectionStart = position - 1
             Form1.TextBox1.SelectionLength = Len(TextBox2.Text)
             start = Form1.TextBox1.SelectionStart + Len(TextBox2.Text) + 1
             count = count + 1
