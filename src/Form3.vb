@@ -4,7 +4,7 @@ Public Class Form3
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' An empty search string would match at every position, so the loop could not end.
-        If TextBox1.Text = "" Then : Exit Sub : End If
+        If TextBox1.Text = "" Then Exit Sub
         Dim position As Integer = InStr(1, Form1.TextBox1.Text, TextBox1.Text, CompareMethod.Binary)
         While Not position = 0
             Form1.TextBox1.SelectionStart = position - 1
